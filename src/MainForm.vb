@@ -130,8 +130,15 @@ Public Class MainForm
                 FileOpen(fileNo, ofCCFile.FileName, OpenMode.Binary)
                 ' Fills the header structure field by field from the start of the file; the rest
                 ' of the file is not read.
-                FileGet(fileNo, LSAHeader)
-                FileClose(fileNo)
+                Try
+                    FileGet(fileNo, LSAHeader)
+                Catch ex As Exception
+                    ' A file shorter than the header can't be read.
+                    MessageBox.Show("INVALID LSA File")
+                    Return
+                Finally
+                    FileClose(fileNo)
+                End Try
 
                 ' The path is kept only after a valid read; an empty path means that nothing is
                 ' loaded.

@@ -43,8 +43,8 @@ Public Class MainFormTests
     End Function
 
     ''' <summary>
-    ''' Runs the action while a timer clicks the AcceptButton of the modal form it opens;
-    ''' returns that form's type name, or Nothing when none opened.
+    ''' Runs the action while a timer clicks the AcceptButton of each modal form it opens;
+    ''' returns the last one's type name, or Nothing when none opened.
     ''' </summary>
     Private Shared Function Answered(action As Action) As String
         Dim shown As String = Nothing
@@ -53,7 +53,6 @@ Public Class MainFormTests
                 Sub()
                     For Each dialog As Form In Application.OpenForms
                         If dialog.Modal AndAlso dialog.AcceptButton IsNot Nothing Then
-                            timer.Stop()
                             shown = dialog.GetType().Name
                             dialog.AcceptButton.PerformClick()
                             Exit For
@@ -129,6 +128,12 @@ Public Class MainFormTests
                 Assert.False(form.btGerman.Enabled)
                 Assert.True(form.btAllies.Enabled)
                 Assert.NotNull(form.AlliesAxisPictureBox.Image)
+                ' A file shorter than the header shows a message, is closed and leaves the form as it was.
+                form.ofCCFile.FileName = Path.Combine(Path.GetDirectoryName(file), "short.lsa")
+                IO.File.WriteAllBytes(form.ofCCFile.FileName, New Byte(99) {})
+                Assert.Equal("MessageBoxForm", Answered(AddressOf form.OpenFileToolStripMenuItem.PerformClick))
+                IO.File.Open(form.ofCCFile.FileName, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+                Assert.Equal(file, form.SaveGameFileName.Text)
             End Sub)
     End Sub
 
