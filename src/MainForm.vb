@@ -184,14 +184,20 @@ Public Class MainForm
 
     Private Sub btAllies_Click(sender As Object, e As EventArgs) Handles btAllies.Click
 
-        rtOperationDescription.Text = encText.GetString(LSAHeader.AlliesOperationDescription)
+        ' Before a file is loaded the header holds no description.
+        If SaveGameFile <> "" Then
+            rtOperationDescription.Text = encText.GetString(LSAHeader.AlliesOperationDescription)
+        End If
         OwnFunctions.FlipSides(0)
 
     End Sub
 
     Private Sub btGerman_Click(sender As Object, e As EventArgs) Handles btGerman.Click
 
-        rtOperationDescription.Text = encText.GetString(LSAHeader.AxisOperationDescription)
+        ' Before a file is loaded the header holds no description.
+        If SaveGameFile <> "" Then
+            rtOperationDescription.Text = encText.GetString(LSAHeader.AxisOperationDescription)
+        End If
         OwnFunctions.FlipSides(1)
 
     End Sub

@@ -139,6 +139,11 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub SideButtonsSwapDescriptionButtonsAndPicture()
+        WithForm(Nothing,
+            Sub(form)
+                form.btAllies.PerformClick()
+                Assert.Equal({"", False}, {form.rtOperationDescription.Text, form.btAllies.Enabled})
+            End Sub)
         WithForm(NewSave(1, 1),
             Sub(form)
                 Dim axisPicture = form.AlliesAxisPictureBox.Image
