@@ -57,7 +57,7 @@ Partial Class MainForm
         Me.chbAHFEIAllies = New System.Windows.Forms.CheckBox()
         Me.chbNAOIAllies = New System.Windows.Forms.CheckBox()
         Me.chbASTEAllies = New System.Windows.Forms.CheckBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lbAOO = New System.Windows.Forms.Label()
         Me.lbAHFEI = New System.Windows.Forms.Label()
         Me.lbNAOI = New System.Windows.Forms.Label()
         Me.lbASTE = New System.Windows.Forms.Label()
@@ -166,7 +166,7 @@ Partial Class MainForm
         Me.Command.Controls.Add(Me.chbAHFEIAllies)
         Me.Command.Controls.Add(Me.chbNAOIAllies)
         Me.Command.Controls.Add(Me.chbASTEAllies)
-        Me.Command.Controls.Add(Me.Label1)
+        Me.Command.Controls.Add(Me.lbAOO)
         Me.Command.Controls.Add(Me.lbAHFEI)
         Me.Command.Controls.Add(Me.lbNAOI)
         Me.Command.Controls.Add(Me.lbASTE)
@@ -416,14 +416,14 @@ Partial Class MainForm
         Me.chbASTEAllies.TabIndex = 14
         Me.chbASTEAllies.UseVisualStyleBackColor = True
         '
-        'Label1
+        'lbAOO
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(79, 289)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(133, 13)
-        Me.Label1.TabIndex = 13
-        Me.Label1.Text = "ALWAYS OBEY ORDERS"
+        Me.lbAOO.AutoSize = True
+        Me.lbAOO.Location = New System.Drawing.Point(79, 289)
+        Me.lbAOO.Name = "lbAOO"
+        Me.lbAOO.Size = New System.Drawing.Size(133, 13)
+        Me.lbAOO.TabIndex = 13
+        Me.lbAOO.Text = "ALWAYS OBEY ORDERS"
         '
         'lbAHFEI
         '
@@ -579,7 +579,7 @@ Partial Class MainForm
     Friend WithEvents chbAHFEIAllies As System.Windows.Forms.CheckBox
     Friend WithEvents chbNAOIAllies As System.Windows.Forms.CheckBox
     Friend WithEvents chbASTEAllies As System.Windows.Forms.CheckBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lbAOO As System.Windows.Forms.Label
     Friend WithEvents lbAHFEI As System.Windows.Forms.Label
     Friend WithEvents lbNAOI As System.Windows.Forms.Label
     Friend WithEvents lbASTE As System.Windows.Forms.Label
