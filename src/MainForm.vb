@@ -39,26 +39,26 @@ Public Class MainForm
     End Sub
 
     Public Sub SetCheckboxesAndDropdowns()
-        cbDifficultyAllies.SelectedIndex = Int(LSAHeader.AlliesDifficulty)
-        cbDifficultyGermans.SelectedIndex = Int(LSAHeader.AxisDifficulty)
-        cbBattleTimer.SelectedValue = Int(LSAHeader.Timer)
-        OwnFunctions.FlipSides(Int(LSAHeader.PlayerSide))
+        cbDifficultyAllies.SelectedIndex = LSAHeader.AlliesDifficulty
+        cbDifficultyGermans.SelectedIndex = LSAHeader.AxisDifficulty
+        cbBattleTimer.SelectedValue = LSAHeader.Timer
+        OwnFunctions.FlipSides(LSAHeader.PlayerSide)
 
         ' Any nonzero flag shows as checked, and saving writes it back as 1.
-        chbASTEGermans.Checked = Int(LSAHeader.AxisAlwaysSeeTheEnemy)
-        chbASTEAllies.Checked = Int(LSAHeader.AlliesAlwaysSeeTheEnemy)
-        chbNAOIGermans.Checked = Int(LSAHeader.AxisNeverActOnInitiative)
-        chbNAOIAllies.Checked = Int(LSAHeader.AlliesNeverActOnInitiative)
-        chbAHFEIGermans.Checked = Int(LSAHeader.AxisAlwaysHaveFullEnemyInfo)
-        chbAHFEIAllies.Checked = Int(LSAHeader.AlliesAlwaysHaveFullEnemyInfo)
-        chbAOOGermans.Checked = Int(LSAHeader.AxisAlwayObeyOrders)
-        chbAOOAllies.Checked = Int(LSAHeader.AlliesAlwayObeyOrders)
-        chbWFMGTL.Checked = Int(LSAHeader.WhenForceMoraleGetsTooLow)
+        chbASTEGermans.Checked = LSAHeader.AxisAlwaysSeeTheEnemy
+        chbASTEAllies.Checked = LSAHeader.AlliesAlwaysSeeTheEnemy
+        chbNAOIGermans.Checked = LSAHeader.AxisNeverActOnInitiative
+        chbNAOIAllies.Checked = LSAHeader.AlliesNeverActOnInitiative
+        chbAHFEIGermans.Checked = LSAHeader.AxisAlwaysHaveFullEnemyInfo
+        chbAHFEIAllies.Checked = LSAHeader.AlliesAlwaysHaveFullEnemyInfo
+        chbAOOGermans.Checked = LSAHeader.AxisAlwayObeyOrders
+        chbAOOAllies.Checked = LSAHeader.AlliesAlwayObeyOrders
+        chbWFMGTL.Checked = LSAHeader.WhenForceMoraleGetsTooLow
         ' Setting Checked raises CheckedChanged only when the value changes, so the visibility is
         ' also set below for an unchanged box.
-        chbWTEI.Checked = Int(LSAHeader.WhenTimeExpiresIn)
-        chbATAVL.Checked = Int(LSAHeader.AfterTakingAllVLs)
-        chbTMW.Checked = Int(LSAHeader.TwoMinuteWarning)
+        chbWTEI.Checked = LSAHeader.WhenTimeExpiresIn
+        chbATAVL.Checked = LSAHeader.AfterTakingAllVLs
+        chbTMW.Checked = LSAHeader.TwoMinuteWarning
 
         If chbATAVL.Checked Then
             chbTMW.Visible = True

@@ -3,9 +3,7 @@ Module OwnFunctions
     ''' Always returns True, whatever the filename.
     ''' </summary>
     Function validFile(ByVal filename As String) As Boolean
-        Dim returnvalue As Boolean = True
-
-        Return returnvalue
+        Return True
     End Function
 
     Function returnHexValues(ByVal bytearray() As Byte) As String
